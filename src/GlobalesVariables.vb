@@ -5,7 +5,7 @@ Module GlobalesVariables
 
     Public ReadOnly Property ExecutablePath() As String
         Get
-            Return KD.SDK.Environment.Location
+            Return Environment.Location
         End Get
     End Property
 

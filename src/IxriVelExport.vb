@@ -10,7 +10,7 @@ Imports System.Xml.Serialization
 Imports System.Text
 
 Public Class IxriVelExport
- Inherits Scene
+ Inherits InsituUtils.Scene
 
  Private Const CABECERA As String = ""
  Private Const LINEA_PEDIDO As String = ""
@@ -507,7 +507,7 @@ Public Class IxriVelExport
    While (sr.EndOfStream = False)
     Dim linea As String = sr.ReadLine().TrimStart(" "c)
     If linea.StartsWith("<Datos") Then
-     linea = linea.Replace(" xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema""", "")
+     linea = linea.Replace(" xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance""", "").Replace(" xmlns:xsd=""http://www.w3.org/2001/XMLSchema""", "")
     End If
     lista.Add(linea)
    End While

@@ -1690,3 +1690,392 @@ Public Class DatosPedido
         End Set
     End Property
 End Class
+
+<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.1055.0"),  _
+ Global.System.SerializableAttribute(),  _
+ Global.System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true),  _
+ Global.System.Xml.Serialization.XmlRootAttribute([Namespace]:="", IsNullable:=false)>  _
+Public Class Datos
+    
+    Private empresaField() As DatosEmpresa
+    
+    Private clienteField() As DatosCliente
+    
+    Private pedidoField() As DatosPedido
+    
+    Private lineas_PedidoField() As DatosLineas_PedidoLinea
+    
+    Private puertasField() As DatosPuertasFrente
+    
+    Private variablesField() As DatosVariablesVariable
+    
+    <Global.System.Xml.Serialization.XmlElementAttribute("Empresa")>  _
+    Public Property Empresa() As DatosEmpresa()
+        Get
+            Return Me.empresaField
+        End Get
+        Set
+            Me.empresaField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlElementAttribute("Cliente")>  _
+    Public Property Cliente() As DatosCliente()
+        Get
+            Return Me.clienteField
+        End Get
+        Set
+            Me.clienteField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlElementAttribute("Pedido")>  _
+    Public Property Pedido() As DatosPedido()
+        Get
+            Return Me.pedidoField
+        End Get
+        Set
+            Me.pedidoField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlArrayItemAttribute("PedidoLinea", IsNullable:=false)>  _
+    Public Property Lineas_Pedido() As DatosLineas_PedidoLinea()
+        Get
+            Return Me.lineas_PedidoField
+        End Get
+        Set
+            Me.lineas_PedidoField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlArrayItemAttribute("Frente", IsNullable:=false)>  _
+    Public Property Puertas() As DatosPuertasFrente()
+        Get
+            Return Me.puertasField
+        End Get
+        Set
+            Me.puertasField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlArrayItemAttribute("Variable", IsNullable:=false)>  _
+    Public Property Variables() As DatosVariablesVariable()
+        Get
+            Return Me.variablesField
+        End Get
+        Set
+            Me.variablesField = value
+        End Set
+    End Property
+End Class
+
+<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.1055.0"),  _
+ Global.System.SerializableAttribute(),  _
+ Global.System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true)>  _
+Public Class DatosEmpresa
+    
+    Private nIFField As String
+    
+    Private nombreField As String
+    
+    Private direccionField As String
+    
+    Private paisField As String
+    
+    Private localidadField As String
+    
+    Private provinciaField As String
+    
+    Private cpField As String
+    
+    Private telefonoField As String
+    
+    Private faxField As String
+    
+    Private n_EntregaField As String
+    
+    Private d_EntregaField As String
+    
+    Private l_EntregaField As String
+    
+    Private p_EntregaField As String
+    
+    Private pa_EntregaField As String
+    
+    Private cp_EntregaField As String
+    
+    Private t_EntregaField As String
+    
+    Private ivaField As String
+    
+    Private des_ConsumoField As String
+    
+    Private margenField As String
+    
+    Private pesetas_PuntoField As String
+    
+    Private des_Pronto_PagoField As String
+    
+    Private des_TransporteField As String
+    
+    Private recargo_EquiField As String
+    
+    Private cod_EmpresaField As String
+    
+    Private claveField As String
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property NIF() As String
+        Get
+            Return Me.nIFField
+        End Get
+        Set
+            Me.nIFField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Nombre() As String
+        Get
+            Return Me.nombreField
+        End Get
+        Set
+            Me.nombreField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Direccion() As String
+        Get
+            Return Me.direccionField
+        End Get
+        Set
+            Me.direccionField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Pais() As String
+        Get
+            Return Me.paisField
+        End Get
+        Set
+            Me.paisField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Localidad() As String
+        Get
+            Return Me.localidadField
+        End Get
+        Set
+            Me.localidadField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Provincia() As String
+        Get
+            Return Me.provinciaField
+        End Get
+        Set
+            Me.provinciaField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Cp() As String
+        Get
+            Return Me.cpField
+        End Get
+        Set
+            Me.cpField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Telefono() As String
+        Get
+            Return Me.telefonoField
+        End Get
+        Set
+            Me.telefonoField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Fax() As String
+        Get
+            Return Me.faxField
+        End Get
+        Set
+            Me.faxField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property N_Entrega() As String
+        Get
+            Return Me.n_EntregaField
+        End Get
+        Set
+            Me.n_EntregaField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property D_Entrega() As String
+        Get
+            Return Me.d_EntregaField
+        End Get
+        Set
+            Me.d_EntregaField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property L_Entrega() As String
+        Get
+            Return Me.l_EntregaField
+        End Get
+        Set
+            Me.l_EntregaField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property P_Entrega() As String
+        Get
+            Return Me.p_EntregaField
+        End Get
+        Set
+            Me.p_EntregaField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Pa_Entrega() As String
+        Get
+            Return Me.pa_EntregaField
+        End Get
+        Set
+            Me.pa_EntregaField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Cp_Entrega() As String
+        Get
+            Return Me.cp_EntregaField
+        End Get
+        Set
+            Me.cp_EntregaField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property T_Entrega() As String
+        Get
+            Return Me.t_EntregaField
+        End Get
+        Set
+            Me.t_EntregaField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Iva() As String
+        Get
+            Return Me.ivaField
+        End Get
+        Set
+            Me.ivaField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Des_Consumo() As String
+        Get
+            Return Me.des_ConsumoField
+        End Get
+        Set
+            Me.des_ConsumoField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Margen() As String
+        Get
+            Return Me.margenField
+        End Get
+        Set
+            Me.margenField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Pesetas_Punto() As String
+        Get
+            Return Me.pesetas_PuntoField
+        End Get
+        Set
+            Me.pesetas_PuntoField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Des_Pronto_Pago() As String
+        Get
+            Return Me.des_Pronto_PagoField
+        End Get
+        Set
+            Me.des_Pronto_PagoField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Des_Transporte() As String
+        Get
+            Return Me.des_TransporteField
+        End Get
+        Set
+            Me.des_TransporteField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Recargo_Equi() As String
+        Get
+            Return Me.recargo_EquiField
+        End Get
+        Set
+            Me.recargo_EquiField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Cod_Empresa() As String
+        Get
+            Return Me.cod_EmpresaField
+        End Get
+        Set
+            Me.cod_EmpresaField = value
+        End Set
+    End Property
+    
+    <Global.System.Xml.Serialization.XmlAttributeAttribute()>  _
+    Public Property Clave() As String
+        Get
+            Return Me.claveField
+        End Get
+        Set
+            Me.claveField = value
+        End Set
+    End Property
+End Class

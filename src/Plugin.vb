@@ -30,7 +30,7 @@ Public Class Plugin
         End Set
     End Property
 
-    Public ReadOnly Property GoScene() As Scene
+    Public ReadOnly Property GoScene() As KD.SDK.Scene
         Get
             GoScene = _Appli.Scene
 
@@ -124,6 +124,8 @@ Public Class Plugin
                 GbOk = GoScene.FileExportXML(GlobalesVariables.XMLPath, False)
                 Me.Escena = New IxriVelExport(0, GlobalesVariables.XMLPath, _TipoEspecialAux, Me)
                 Me.Escena.Config = _Config
+                Call New frmPpal(Me.Escena).ShowDialog()
+                GenerarXmlPino(Me.Escena)
 
             Else
                 MessageBox.Show("Imposible procesar. La escena debe pertenecer a " & "Fabricante Ejemplo" & ".", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

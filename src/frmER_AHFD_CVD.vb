@@ -76,8 +76,7 @@ Public Class frmER_AHFD_CVD
 
     Private Sub bOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bOK.Click
         _FaltanDatos = False
-        ' Only AC and FC are required; D and AG keep their designer defaults. If the form closes
-        ' another way, AC, FC, D and AG stay Nothing.
+        ' Only AC and FC are required; D and AG keep their designer defaults.
         If tAC.Text = "" Or tFC.Text = "" Then
             _FaltanDatos = True
             MessageBox.Show("Falta introducir algún parámetro.", "Error")
@@ -92,5 +91,9 @@ Public Class frmER_AHFD_CVD
         If Not _FaltanDatos Then
             Me.Close()
         End If
+    End Sub
+
+    Private Sub frmER_AHFD_CVD_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If _FaltanDatos Then e.Cancel = True
     End Sub
 End Class
