@@ -3,11 +3,12 @@
 Public Class Scene
 
     Private ReadOnly _Acabados As List(Of FinishModel)
+    Private ReadOnly _Todos As List(Of Item)
 
     Public ReadOnly Property Nombre As String
     Public ReadOnly Property Heading As Heading
     ''' <summary>
-    ''' Los artículos de primer nivel de la escena.
+    ''' Los artículos de primer nivel del proveedor general: los del pedido.
     ''' </summary>
     Public ReadOnly Property Articulos As List(Of Item)
 
@@ -20,7 +21,8 @@ Public Class Scene
         Nombre = raiz.@Nombre
         Heading = New Heading(cabecera)
         _Acabados = FinishModel.Leer(cabecera)
-        Articulos = raiz.Elements("Item").Select(Function(x) New Item(x, Heading.Modelo)).ToList()
+        _Todos = raiz.Elements("Item").Select(Function(x) New Item(x, Heading.Modelo)).ToList()
+        Articulos = ArticulosPorProveedor(Heading.Proveedor)
     End Sub
 
     Public ReadOnly Property ProveedorGeneral As Supplier
@@ -30,7 +32,7 @@ Public Class Scene
     End Property
 
     Public Function ArticulosPorProveedor(ByVal identificador As String) As List(Of Item)
-        Return Articulos.Where(Function(a) a.Proveedor = identificador).ToList()
+        Return _Todos.Where(Function(a) a.Proveedor = identificador).ToList()
     End Function
 
     Public ReadOnly Property Frente As FinishModel

@@ -32,11 +32,13 @@ Public Class PluginTests
         Assert.Equal({"Falta introducir algún parámetro.", "Enlace generado correctamente."}, Mensajes)
         ' Points: E_AHF adds 15; the tall unit's E_F10_SB1 + E_CVC become ED_F10_CVC_SB1, 25 %;
         ' the display case is 0.6 x 0.72 m at 50; the specials' own lines go to 0.
-        Assert.Equal({"415", "0", "1125", "0", "0", "350", "21.6", "300", "0"},
+        ' The other supplier's oven (10) stays as loaded, out of the list and the order.
+        Assert.Equal({"415", "0", "1125", "0", "0", "520", "350", "21.6", "300", "0"},
                      New Appli().Scene.Objetos.Select(Function(o) o.@Puntos))
         Assert.EndsWith("Incremento: E_AHF - 15 puntos", Objeto(1, "Descripcion"))
         Assert.Contains("AC: 5 - FC: 5 - RDC: 5" & vbCrLf & "Incremento: ED_F10_CVC_SB1 - 25 %", Objeto(3, "Descripcion"))
         Assert.EndsWith("CRISTAL TRANSPARENTE - 21.6 puntos", Objeto(7, "Descripcion"))
+        Assert.Equal("Horno multifunción 60", Objeto(10, "Descripcion"))
         Assert.Equal({"B60 415", "E_AHF 0", "C60H 1125", "E_F10_SB1 0", "E_CVC 0", "A60V 350", "PV60 21.6", "B40 300", "CS_B40 0"}, Lista)
 
         Dim datos = XDocument.Load(Pedido).Root
