@@ -29,12 +29,11 @@ Public Class Environment
 
             If iniData.IsSection Then
                 Dim seccionEncontrada = iniData.ReadSection()
-                ' A repeated section header leaves the current section unchanged, so its keys keep
-                ' going into the previous section.
+                ' A repeated section header takes its keys back into that section.
                 If Not _Values.ContainsKey(seccionEncontrada) Then
                     _Values.Add(seccionEncontrada, New Dictionary(Of String, String))
-                    seccion = seccionEncontrada
                 End If
+                seccion = seccionEncontrada
             End If
 
             If iniData.IsParKeyValue Then

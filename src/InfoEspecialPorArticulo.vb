@@ -501,7 +501,8 @@ Public Class InfoEspecialPorArticulo
 
                             Dim sobredimensinoAux As String = infoEsp.TipoSobredimensionadoF(referenciaEspecial)
 
-                            If articuloManillaEnElArmario And articuloEnElArmario Then
+                            ' A suffix already shortened to "_SB" above is not shortened again.
+                            If articuloManillaEnElArmario And articuloEnElArmario And sobredimensinoAux <> InfoEspecial.SB Then
                                 sobredimensinoAux = sobredimensinoAux.Substring(0, sobredimensinoAux.Length - 1)
                             End If
 

@@ -869,7 +869,7 @@ Public Class Plugin
     End Function
 
     Private Function PuntosDeCatalogo(ByVal id As Long) As Double
-        PuntosDeCatalogo = PuntosDeCatalogo = CDbl((Me.GoScene.ObjectGetInfo(id, SceneEnum.ObjectInfo.ExportPrice)))
+        PuntosDeCatalogo = CDbl((Me.GoScene.ObjectGetInfo(id, SceneEnum.ObjectInfo.ExportPrice)))
 
     End Function
 
@@ -1300,7 +1300,8 @@ Public Class Plugin
     ''' Tall-unit remap: when the article's Alto is over 900 and the code has a _CVC, _CVD or _CVI
     ''' part (a _CVDI part also matches _CVD), a "D" is appended to the first segment. Examples:
     ''' "E_CVC" becomes "ED_CVC", "ER_CVD" becomes "ERD_CVD", "EDCO_AHF_CVI" becomes
-    ''' "EDCOD_AHF_CVI". At 900 or below, or without those parts, the key comes back unchanged.
+    ''' "EDCOD_AHF_CVI". At 900 or below, without those parts, or when the first segment already
+    ''' ends in "D" (a tall code such as "ED_CVC"), the key comes back unchanged.
     ''' </summary>
     Private Function AlterKeyRefItem90(ByVal articulo As InsituUtils.Item, ByVal keyRef As String) As String
         Dim keyRefDevuelta = keyRef
@@ -1311,7 +1312,7 @@ Public Class Plugin
                 ' Empty segments are dropped by RemoveEmptyEntries, so a doubled underscore in the
                 ' key collapses to one in the result.
                 Dim tkeyRef = keyRef.Split("_".ToCharArray, StringSplitOptions.RemoveEmptyEntries)
-                tkeyRef(0) = tkeyRef(0) & "D"
+                If Not tkeyRef(0).EndsWith("D") Then tkeyRef(0) = tkeyRef(0) & "D"
 
                 For Each parte In tkeyRef
                     keyRefDevuelta &= parte & "_"

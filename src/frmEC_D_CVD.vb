@@ -13,7 +13,7 @@ Public Class frmEC_D_CVD
     End Get
     Set(ByVal value As String)
       Dim valor As String = value
-      If value > "500" Then
+      If Val(value) > 500 Then
         valor = "308"
       Else
         valor = "132"

@@ -34,10 +34,8 @@ Public Class frmEC_D_CVI
             Return _FD
         End Get
         Set(ByVal Value As String)
-            ' Never stores the value passed in: "308" when it sorts after "500" as text, else
-            ' "132". Because the comparison is by string, "900" gives "308" and "1000" gives
-            ' "132".
-            If Value > "500" Then
+            ' Never stores the value passed in: "308" when it is above 500, else "132".
+            If Val(Value) > 500 Then
                 Value = "308"
             Else
                 Value = "132"

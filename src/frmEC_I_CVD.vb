@@ -10,7 +10,7 @@ Public Class frmEC_I_CVD
         Set(sFondo As String)
             ' Any depth is replaced by one of two fixed values, so FI never returns the value that
             ' was assigned.
-            If sFondo > "500" Then
+            If Val(sFondo) > 500 Then
                 sFondo = "308"
             Else
                 sFondo = "132"

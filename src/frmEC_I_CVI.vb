@@ -31,9 +31,8 @@ Public Class frmEC_I_CVI
         Set(ByVal value As String)
 
             Dim myValue = value
-            ' Compares as text, not numbers: "60" counts as above "500" and "1000" does not. The
-            ' given value is never stored, only one of the two fixed strings.
-            If value > "500" Then
+            ' The given value is never stored, only one of the two fixed strings.
+            If Val(value) > 500 Then
                 myValue = "308"
             Else
                 myValue = "132"

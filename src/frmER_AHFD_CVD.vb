@@ -13,9 +13,8 @@ Public Class frmER_AHFD_CVD
             Return _FI
         End Get
         Set(ByVal value As String)
-            ' The value is always replaced: above "600" gives "580", anything else "330". The
-            ' comparison is between strings, so "700" yields "580".
-            If value > "600" Then
+            ' The value is always replaced: above 600 gives "580", anything else "330".
+            If Val(value) > 600 Then
                 value = "580"
             Else
                 value = "330"
@@ -30,7 +29,7 @@ Public Class frmER_AHFD_CVD
         End Get
         Set(ByVal value As String)
             ' Same rule as FI.
-            If value > "600" Then
+            If Val(value) > 600 Then
                 value = "580"
             Else
                 value = "330"

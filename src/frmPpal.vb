@@ -10,7 +10,7 @@ Public Class frmPpal
     Public Property Escena As IxriVelExport
 
     Private _Proveedor
-    Private _ListaItems
+    Private _ListaItems = New List(Of Item)
 
     Public Sub New()
         ' This call is required by the Windows Form Designer.
@@ -30,7 +30,7 @@ Public Class frmPpal
         _Proveedor = _Escena.ProveedorGeneral
 
         ' The item list is loaded only when the scene has a general supplier; otherwise
-        ' _ListaItems stays Nothing.
+        ' _ListaItems stays empty.
         If Not IsNothing(_Proveedor) Then
             _ListaItems = _Escena.ArticulosPorProveedor(_Proveedor.Identificador)
         End If

@@ -8,6 +8,7 @@ Public Class DialogosTests
     ''' </summary>
     <Theory>
     <InlineData("E_CVC", 2100, "frmCVC", "AC: 5 - FC: 5 - RDC: 5" & vbCrLf & "Incremento: ED_CVC")>
+    <InlineData("ED_CVC", 2100, "frmCVC", "AC: 5 - FC: 5 - RDC: 5" & vbCrLf & "Incremento: ED_CVC")>
     <InlineData("E_CVD", 720, "frmCVD", "AC: 5 - FC: 5")>
     <InlineData("E_CVI", 720, "frmCVI", "AC: 5 - FC: 5")>
     <InlineData("E_CVDI", 720, "frmCVDI", "ACI: 5 - FCI: 5")>
@@ -42,6 +43,19 @@ Public Class DialogosTests
         Assert.Empty(Cerrados)
         Assert.Equal({"Falta introducir algún parámetro.", "Enlace generado correctamente."}, Mensajes)
         Assert.Contains(texto, Objeto(1, "Descripcion"))
+    End Sub
+
+    ''' <summary>
+    ''' The corner dialogs' fixed depths follow the size as a number: 1000 is above the threshold, 60 below.
+    ''' </summary>
+    <Fact>
+    Sub LosFondosFijosSiguenLaMedida()
+        Dim medidas = {"1000", "60"}
+        Assert.Equal({"308", "132"}, medidas.Select(Function(m) New frmEC_D_CVD("B60", "600", "720", m).FD))
+        Assert.Equal({"308", "132"}, medidas.Select(Function(m) New frmEC_D_CVI("B60", "600", "720", m).FD))
+        Assert.Equal({"308", "132"}, medidas.Select(Function(m) New frmEC_I_CVD("B60", "600", "720", m).FI))
+        Assert.Equal({"308", "132"}, medidas.Select(Function(m) New frmEC_I_CVI("B60", "600", "720", m).FI))
+        Assert.Equal({"580 580", "330 330"}, medidas.Select(Function(m) New frmER_AHFD_CVD("B60", m, "720", "580")).Select(Function(f) f.FI & " " & f.FD))
     End Sub
 
 End Class

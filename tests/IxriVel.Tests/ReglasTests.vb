@@ -16,6 +16,8 @@ Public Class ReglasTests
     Sub ElCodigoCombinadoSigueSusReglas()
         ' A cabinet with both an F10 and an E_AHF entry turns E_F10 into E_AHF.
         Assert.Equal("E_AHF_SB1", Codigo("E_F10_SB1*", "E_AHF*"))
+        ' There the oversize suffix is shortened once, before or after the cut-out goes in.
+        Assert.Equal("E_AHF_CPA_CVC_SB", Codigo("E_AHF_CPA*", "E_F10_SB1", "E_CVC"))
         ' An EDCOD_AHF cut-out replaces the whole code.
         Assert.Equal("EDCOD_AHF_CVC", Codigo("EDCO_AHF*", "EDCOD_AHF_CVC"))
         ' With no base entry the first one is the base.
@@ -37,11 +39,11 @@ Public Class ReglasTests
     End Sub
 
     <Fact>
-    Sub ElSpaceIniGuardaLaPrimeraClaveYSeccion()
-        File.WriteAllLines(Path.Combine(Carpeta, "PruebaSpace.ini"), {"[InSitu]", "CatalogsDir=primero", "CatalogsDir=segundo", "[Remote]", "[InSitu]", "CatalogsDir=tercero"})
+    Sub ElSpaceIniGuardaLaPrimeraClaveDeCadaSeccion()
+        File.WriteAllLines(Path.Combine(Carpeta, "PruebaSpace.ini"), {"[InSitu]", "CatalogsDir=primero", "CatalogsDir=segundo", "[Remote]", "[InSitu]", "CatalogsDir=tercero", "[Remote]", "CatalogsDir=remoto"})
         Dim entorno As New Environment("PruebaSpace.ini")
         Assert.Equal("primero\", entorno.CatalogsDir)
-        Assert.Equal("tercero\", entorno.CatalogsLocalDir)
+        Assert.Equal("remoto\", entorno.CatalogsLocalDir)
     End Sub
 
 End Class
