@@ -18,8 +18,8 @@ Public Class Environment
 
         Dim seccion As String = ""
 
-        For Each iniFile In Me.iniLines
-            Dim iniData As New IniData(iniFile)
+        For Each iniLine In Me.iniLines
+            Dim iniData As New IniData(iniLine)
 
             ' Whitespace-only lines are not empty here. They match neither test below and are
             ' skipped anyway.

@@ -74,13 +74,13 @@ Module GlobalesVariables
 
     ''' <summary>
     ''' Returns 2 when the object's script contains "VITR(SI2)", 1 for "VITR(SI)", and 0 otherwise.
-    ''' miScence is late-bound and must expose ObjectGetScript.
+    ''' miScene is late-bound and must expose ObjectGetScript.
     ''' </summary>
-    Public Function EsVitrina(ByVal miScence As Object, ByVal sesion As Long, ByVal id As Long) As Integer
+    Public Function EsVitrina(ByVal miScene As Object, ByVal sesion As Long, ByVal id As Long) As Integer
         Dim scriptAux As String = Nothing
         Dim retorno As Integer = 0
 
-        scriptAux = miScence.ObjectGetScript(id)
+        scriptAux = miScene.ObjectGetScript(id)
 
         If scriptAux.Contains("VITR(SI2)") Then
             ' Poner objeto 2

@@ -472,11 +472,11 @@ Public Class InfoEspecialPorArticulo
 
                     If infoEsp.EsSobredimensionado Then
 
-                        Dim sobredimensinoAux As String = infoEsp.TipoSobredimensionado
+                        Dim sobredimensionAux As String = infoEsp.TipoSobredimensionado
 
                         If articuloManillaEnElArmario And articuloEnElArmario Then
                             ' In this case "_SB2" becomes "_SB".
-                            sobredimensinoAux = sobredimensinoAux.Substring(0, sobredimensinoAux.Length - 1)
+                            sobredimensionAux = sobredimensionAux.Substring(0, sobredimensionAux.Length - 1)
                         End If
 
                         tieneSobredimensionado = True
@@ -484,7 +484,7 @@ Public Class InfoEspecialPorArticulo
                         ' At most one oversize suffix is appended: "E_F10" plus "_SB2" gives
                         ' "E_F10_SB2", and a later oversize entry finds "_SB" already present.
                         If Not infoEsp.EsSobredimensionadoF(referenciaEspecial) Then
-                            referenciaEspecial = referenciaEspecial & sobredimensinoAux
+                            referenciaEspecial = referenciaEspecial & sobredimensionAux
                         End If
 
                     End If
@@ -499,14 +499,14 @@ Public Class InfoEspecialPorArticulo
                         ' that segment is.
                         If infoEsp.EsSobredimensionadoF(referenciaEspecial) Then
 
-                            Dim sobredimensinoAux As String = infoEsp.TipoSobredimensionadoF(referenciaEspecial)
+                            Dim sobredimensionAux As String = infoEsp.TipoSobredimensionadoF(referenciaEspecial)
 
                             ' A suffix already shortened to "_SB" above is not shortened again.
-                            If articuloManillaEnElArmario And articuloEnElArmario And sobredimensinoAux <> InfoEspecial.SB Then
-                                sobredimensinoAux = sobredimensinoAux.Substring(0, sobredimensinoAux.Length - 1)
+                            If articuloManillaEnElArmario And articuloEnElArmario And sobredimensionAux <> InfoEspecial.SB Then
+                                sobredimensionAux = sobredimensionAux.Substring(0, sobredimensionAux.Length - 1)
                             End If
 
-                            referenciaEspecial = referenciaEspecial.Replace(infoEsp.TipoSobredimensionadoF(referenciaEspecial), "_" & infoEsp.TipoCajeo & sobredimensinoAux)
+                            referenciaEspecial = referenciaEspecial.Replace(infoEsp.TipoSobredimensionadoF(referenciaEspecial), "_" & infoEsp.TipoCajeo & sobredimensionAux)
 
 
                         Else

@@ -19,7 +19,7 @@ Public Class Plugin
     ''' Holds one entry per processed article with its specials and dialog answers. It is cleared at
     ''' the start of every run and handed to the export.
     ''' </summary>
-    Dim _TipoEspecialAux As New List(Of InfoEspecialPorArticulo)
+    Dim _ListaEspeciales As New List(Of InfoEspecialPorArticulo)
 
     Public Property GoAppli() As Appli
         Get
@@ -117,12 +117,12 @@ Public Class Plugin
             'Debe pertenecer al catálogo del proveedor
             If Me.Escena.Heading.FicheroCatalogo = GlobalesVariables.CatalogName Or Me.Escena.Heading.FicheroCatalogo = GlobalesVariables.CatalogName_Gola Then
 
-                _TipoEspecialAux.Clear()
+                _ListaEspeciales.Clear()
                 TratarItems()
                 ' The scene is exported again after the rewrite, so the export object built next
                 ' reflects the new prices and carries the special data collected during this run.
                 GbOk = GoScene.FileExportXML(GlobalesVariables.XMLPath, False)
-                Me.Escena = New IxriVelExport(0, GlobalesVariables.XMLPath, _TipoEspecialAux, Me)
+                Me.Escena = New IxriVelExport(0, GlobalesVariables.XMLPath, _ListaEspeciales, Me)
                 Me.Escena.Config = _Config
                 Call New frmPpal(Me.Escena).ShowDialog()
                 GenerarXmlPino(Me.Escena)
@@ -184,7 +184,7 @@ Public Class Plugin
                 ' Every article gets an entry, even one with no specials.
                 Dim infoEspecialPorArt As New InfoEspecialPorArticulo(art.ItemId)
                 infoEspecialPorArt.Config = _Config
-                _TipoEspecialAux.Add(infoEspecialPorArt)
+                _ListaEspeciales.Add(infoEspecialPorArt)
                 listaInfoEsp = infoEspecialPorArt.ListaInfoEspecial
 
                 Dim infoVitrinaPorArt As New InfoVitrinaPorArticulo
@@ -220,7 +220,7 @@ Public Class Plugin
 
                     Dim refItem As String = itemSubItem.ReferenciaClave
 
-                    'Comprobornos si hay un cambio en el código del mueble para el caso en que el mueble sea de alto 90
+                    'Comprobamos si hay un cambio en el código del mueble para el caso en que el mueble sea de alto 90
                     refItem = GlobalesVariables.FormatearArticleCode(refItem, "-")
 
                     'Nos preparamos para recoger los especiales detectados en este artículo
@@ -679,18 +679,18 @@ Public Class Plugin
 
                         ' The dimensions read before any special was applied are passed, so a
                         ' special that changes the unit's size does not change this surcharge.
-                        Dim code As Double = vitrinaInfo.CalcularIncrementoVitrina(m_anchoOrig, m_altoOrig)
+                        Dim incrementoVitrina As Double = vitrinaInfo.CalcularIncrementoVitrina(m_anchoOrig, m_altoOrig)
 
                         ' Unlike specials, the display surcharge stays on the sub-item's own line
                         ' and is not moved to the parent.
-                        GbOk = GoScene.ObjectSetInfo(itemSubItem.ItemId, code.ToString, SceneEnum.ObjectInfo.UPS_PRICE)
+                        GbOk = GoScene.ObjectSetInfo(itemSubItem.ItemId, incrementoVitrina.ToString, SceneEnum.ObjectInfo.UPS_PRICE)
 
                         'Conservamos la descripción antes de actualizarla
                         GbOk = GoScene.ObjectRestoreDescription(itemSubItem.ItemId)
 
                         Dim desc = GoScene.ObjectGetInfo(itemSubItem.ItemId, SceneEnum.ObjectInfo.DESC_1)
 
-                        desc = desc & vbCrLf & vitrinaInfo.Nombre & " - " & code & " puntos"
+                        desc = desc & vbCrLf & vitrinaInfo.Nombre & " - " & incrementoVitrina & " puntos"
 
                         GbOk = GoScene.ObjectSetInfo(itemSubItem.ItemId, desc, SceneEnum.ObjectInfo.DESC_1)
 
@@ -1177,17 +1177,17 @@ Public Class Plugin
 
             Case "ER_AHFD_CVC", "ER_AHFD_CVC_SB"
 
-                Dim fER_AHDF_CVC As New frmER_AHFD_CVC(refMueble, ancho, alto, fondo)
-                fER_AHDF_CVC.ShowDialog()
+                Dim fER_AHFD_CVC As New frmER_AHFD_CVC(refMueble, ancho, alto, fondo)
+                fER_AHFD_CVC.ShowDialog()
 
-                Dim FIC = fER_AHDF_CVC.FIC
-                Dim FDC = fER_AHDF_CVC.FDC
+                Dim FIC = fER_AHFD_CVC.FIC
+                Dim FDC = fER_AHFD_CVC.FDC
                 des = des & vbCrLf & "¡¡¡ATENCIÓN CAJEO!!!" & vbCrLf & "FIC: " & FIC & " - FDC: " & FDC
-                RellenaEspecial(infoEsp, alto:=fER_AHDF_CVC.H, fIC:=fER_AHDF_CVC.FIC, fDC:=fER_AHDF_CVC.FDC,
-                                aI:=fER_AHDF_CVC.AI, aD:=fER_AHDF_CVC.AD, fI:=fER_AHDF_CVC.FI, fD:=fER_AHDF_CVC.FD,
-                                aG:=fER_AHDF_CVC.AG,
-                                rIC:=fER_AHDF_CVC.RIC, rDC:=fER_AHDF_CVC.RDC, rVI:=fER_AHDF_CVC.RVI, rVD:=fER_AHDF_CVC.RVD,
-                                dC:=fER_AHDF_CVC.DC)
+                RellenaEspecial(infoEsp, alto:=fER_AHFD_CVC.H, fIC:=fER_AHFD_CVC.FIC, fDC:=fER_AHFD_CVC.FDC,
+                                aI:=fER_AHFD_CVC.AI, aD:=fER_AHFD_CVC.AD, fI:=fER_AHFD_CVC.FI, fD:=fER_AHFD_CVC.FD,
+                                aG:=fER_AHFD_CVC.AG,
+                                rIC:=fER_AHFD_CVC.RIC, rDC:=fER_AHFD_CVC.RDC, rVI:=fER_AHFD_CVC.RVI, rVD:=fER_AHFD_CVC.RVD,
+                                dC:=fER_AHFD_CVC.DC)
 
 
             Case "ER_AHFD_CVD", "ER_AHFD_CVD_SB"
