@@ -11,7 +11,6 @@ Public Class Environment
     End Sub
 
     Private Sub ReadIniFile(ByVal rutaArchivoIni As String)
-        iniLines = New List(Of String)
         Dim spaceFile As New IO.FileInfo(rutaArchivoIni)
         iniLines = IO.File.ReadAllLines(spaceFile.FullName()).ToList()
         _Values = New Dictionary(Of String, Dictionary(Of String, String))()
@@ -56,7 +55,6 @@ Public Class Environment
 
     Public Shared ReadOnly Property Location() As String
         Get
-            Dim result As String = String.Empty
             ' This always ends in a backslash, so callers can append a file name directly.
             Return IO.Path.GetDirectoryName(Application.ExecutablePath) + "\"
         End Get

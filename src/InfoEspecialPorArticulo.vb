@@ -450,8 +450,6 @@ Public Class InfoEspecialPorArticulo
             Dim llevaCajeo As Boolean = False
             Dim tieneSobredimensionado As Boolean = False
 
-            Dim indice As Integer = 0
-
             Dim articuloEnElArmario As Boolean = False
             Dim articuloManillaEnElArmario As Boolean = False
 
@@ -462,13 +460,9 @@ Public Class InfoEspecialPorArticulo
             articuloManillaEnElArmario = _ListaInfoEspecial.Where(Function(x) x.Referencia.Contains("E_AHF")).Any
 
             For Each infoEsp In _ListaInfoEspecial
-                Dim tmpRef As String = infoEsp.Referencia
-
                 ' Entries equal to the chosen base are skipped. The comparison uses the base, not
                 ' the code being built.
-                If tmpRef <> referenciaPadre Then
-
-                    indice = indice + 1
+                If infoEsp.Referencia <> referenciaPadre Then
 
                     If infoEsp.EsSobredimensionado Then
 

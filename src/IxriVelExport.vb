@@ -91,9 +91,8 @@ Public Class IxriVelExport
   ' LINEAS DE PEDIDO... 
   Dim contador As Integer = 0
   For Each article As Item In Articulos
-   Dim infoEsp As InfoEspecialPorArticulo = Nothing
    ' The first entry with a matching ItemId is used, and its EsEspecial is read for every item.
-   infoEsp = _ListaEspeciales.Where(Function(x) x.ItemId = article.ItemId).FirstOrDefault()
+   Dim infoEsp As InfoEspecialPorArticulo = _ListaEspeciales.Where(Function(x) x.ItemId = article.ItemId).FirstOrDefault()
 
    ' Line numbers start at 1 and follow the order of Articulos. Variable rows copy N_Linea, so
    ' the line must be filled before its variables.
@@ -194,7 +193,7 @@ Public Class IxriVelExport
   pedido.N_Estructura = Casco.Nombre
   pedido.Inc_Estructura = _Config.GetConfigValue("Estructura", nombreCasco)
 
-  Dim nombreContorno As String = (Contorno.Nombre)
+  Dim nombreContorno As String = Contorno.Nombre
   If String.IsNullOrEmpty(nombreContorno) Then
    nombreContorno = Perfiles.Nombre
   End If
@@ -270,7 +269,7 @@ Public Class IxriVelExport
   linea.N_Pedido = "9999"
   linea.Codigo = articulo.ReferenciaArticulo
   linea.N_Linea = contadorLineas.ToString()
-  linea.Cantidad = CStr(articulo.Cantidad)
+  linea.Cantidad = articulo.Cantidad
   linea.Descripcion = ""
   linea.C_Material_Ele = articulo.Modelo.Descripcion
   linea.N_Modelo_Ele = articulo.Modelo.Nombre.Split("("c)(0)
@@ -319,10 +318,7 @@ Public Class IxriVelExport
   linea.Fondo_Est = "0"
 
 
-  Dim rutaCatalogo As String = String.Empty
-
-
-  rutaCatalogo = articulo.CatalogName
+  Dim rutaCatalogo As String = articulo.CatalogName
 
   ' The catalog name, with spaces turned into underscores, is the config key, and ".cat" is
   ' appended to its value. For example, "Cocina Base" is looked up as "Cocina_Base".
@@ -335,11 +331,11 @@ Public Class IxriVelExport
   If rutaCatalogo <> _CatalogoActual Then
    _CatalogoActual = rutaCatalogo
    Dim rutaRealPlugin = ObtenerRutaCatalogo(_CatalogoActual, GlobalesVariables.ExecutablePath + "Catalogs")
-   _Plugin.GbOk = _Plugin.GoCatalog.FileLoad(rutaRealPlugin, "<catalog-password>")
+   _Plugin.GbOk = _Plugin.GoCatalog.FileLoad(rutaRealPlugin, GlobalesVariables.CAT_PASS)
   End If
 
   ' TIPO: 
-  linea.Tipo = ProcesarTipo(_Plugin.GoScene.ObjectGetInfo(CInt(articulo.ItemId), SceneEnum.ObjectInfo.poiItemDescriptionClass), articulo.ReferenciaClave)
+  linea.Tipo = ProcesarTipo(_Plugin.GoScene.ObjectGetInfo(articulo.ItemId, SceneEnum.ObjectInfo.poiItemDescriptionClass), articulo.ReferenciaClave)
 
   ' LADO: 
   linea.Lado_Est = AperturaMueble(articulo, linea.Tipo)
@@ -485,18 +481,15 @@ Public Class IxriVelExport
 
  Private Sub GuardaArchivo()
   If Not String.IsNullOrEmpty(_DirSave) Then
-   Dim Fw As System.Xml.Serialization.XmlSerializer
-   Fw = New System.Xml.Serialization.XmlSerializer(GetType(Datos))
+   Dim serializador As New XmlSerializer(GetType(Datos))
    Dim writerSettings As New XmlWriterSettings()
 
    writerSettings.Indent = True
    writerSettings.OmitXmlDeclaration = False
    writerSettings.Encoding = Encoding.GetEncoding("iso-8859-1")
 
-   Using ms As New MemoryStream
-    Using xtw As XmlWriter = XmlWriter.Create(_DirSave, writerSettings)
-     Fw.Serialize(xtw, DocumentoXml)
-    End Using
+   Using xtw As XmlWriter = XmlWriter.Create(_DirSave, writerSettings)
+    serializador.Serialize(xtw, DocumentoXml)
    End Using
 
    ' The file is read back to strip the xsi/xsd namespace declarations from the root Datos line.

@@ -207,8 +207,7 @@ Public Class Plugin
                 puntosEnCatalogo = GoScene.ObjectGetCustomInfo(art.ItemId, "PuntosEnCatalogo")
                 If puntosEnCatalogo = "" Then
                     GbOk = GoScene.ObjectSetCustomInfo(art.ItemId, art.Puntos, "PuntosEnCatalogo")
-                    Dim puntos = art.Puntos
-                    puntosEnCatalogo = puntos.ToString
+                    puntosEnCatalogo = art.Puntos.ToString
                 End If
 
                 'Buscamos especial
@@ -822,9 +821,7 @@ Public Class Plugin
                     'Si no hay especiales hacemos que vuelva a mostrar los puntos orginales
                     GbOk = GoScene.ObjectRestoreDescription(art.ItemId)
 
-                    Dim desc = GoScene.ObjectGetInfo(art.ItemId, SceneEnum.ObjectInfo.DESC_1)
-
-                    GbOk = GoScene.ObjectSetInfo(art.ItemId, puntosEnCatalogo.ToString, SceneEnum.ObjectInfo.UPS_PRICE)
+                    GbOk = GoScene.ObjectSetInfo(art.ItemId, puntosEnCatalogo, SceneEnum.ObjectInfo.UPS_PRICE)
 
 
                 End If
@@ -869,7 +866,7 @@ Public Class Plugin
     End Function
 
     Private Function PuntosDeCatalogo(ByVal id As Long) As Double
-        PuntosDeCatalogo = CDbl((Me.GoScene.ObjectGetInfo(id, SceneEnum.ObjectInfo.ExportPrice)))
+        PuntosDeCatalogo = CDbl(Me.GoScene.ObjectGetInfo(id, SceneEnum.ObjectInfo.ExportPrice))
 
     End Function
 
@@ -911,8 +908,6 @@ Public Class Plugin
 
                 des = des & vbCrLf & "¡¡¡ATENCIÓN CAJEO!!!" & vbCrLf & "AC: " & AC & " - FC: " & FC
 
-                infoEsp.AC = AC
-                infoEsp.FC = FC
                 RellenaEspecial(infoEsp, AC, FC)
 
 

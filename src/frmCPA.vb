@@ -21,8 +21,6 @@ Public Class frmCPA
         ' Inicializa form, etc.
         InitializeComponent()
         _refClave = refClave
-        ' Por defecto
-        _FaltanDatos = True
     End Sub
 
     Private Sub frmCPA_Load(sender As Object, e As EventArgs) Handles MyBase.Load

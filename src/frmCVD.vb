@@ -21,8 +21,6 @@ Public Class frmCVD
         ' Inicializa form, etc.
         InitializeComponent()
         _refClave = refClave
-        ' Por defecto
-        _FaltanDatos = True
     End Sub
 
     Private Sub frmCVD_Load(sender As Object, e As EventArgs) Handles MyBase.Load

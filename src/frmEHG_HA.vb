@@ -40,7 +40,6 @@ Public Class frmEHG_HA
         If _FaltanDatos Then
             e.Cancel = True
         End If
-        Exit Sub
     End Sub
 
 End Class

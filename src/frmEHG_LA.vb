@@ -52,7 +52,6 @@ Public Class frmEHG_LA
         If _FaltanDatos Then
             e.Cancel = True
         End If
-        Exit Sub
     End Sub
 
 End Class
